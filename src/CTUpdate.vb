@@ -110,7 +110,7 @@ Public Class CTUpdate
             End Select
             Dim st As String
 
-            st = "https://updates.example/files/setup.exe"
+            st = ConfigurationManager.AppSettings("UpdateAddress")
 
             Dim DOWNLOAD As New System.Net.WebClient
             DOWNLOAD.DownloadFile(st, Dir & "\PriroLio.exe")
