@@ -59,8 +59,17 @@ Namespace Global.Bunifu.UI.WinForms
             control.Visible = True
             For frame = 1 To frames
                 control.Left = place - control.Width * (frames - frame) \ frames
-                control.Parent.Refresh()
+                control.Parent.Invalidate(True)
+                Redraw(control.TopLevelControl)
                 Thread.Sleep(Interval)
+            Next
+        End Sub
+
+        ''' <summary>Paints the window now without a nested message loop, which under Mono would swallow the request to quit.</summary>
+        Private Shared Sub Redraw(surface As Control)
+            surface.Update()
+            For Each child As Control In surface.Controls
+                Redraw(child)
             Next
         End Sub
     End Class
