@@ -54,7 +54,7 @@ Namespace Global.Bunifu.UI.WinForms
         ''' <summary>Slides the hidden control in sideways to its place (HorizSlide) and returns once it stands shown.</summary>
         Public Sub ShowSync(control As Control)
             Dim place = control.Left
-            Dim frames = Math.Max(1, Math.Min(CInt(1 / TimeStep), MaxAnimationTime \ Math.Max(1, Interval)))
+            Dim frames = Math.Min(CInt(1 / TimeStep), MaxAnimationTime \ Interval)
             control.Left = place - control.Width
             control.Visible = True
             For frame = 1 To frames
