@@ -26,7 +26,7 @@ Public Class CTUpdate
         fn = FreeFile()
         FileOpen(fn, strTmpFileName, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
         Do While Not EOF(fn)
-            tmp = LineInput(fn) + vbCrLf
+            tmp = LineInput(fn)
             r = Split(tmp, "|")
             If Button_head.Text = "V" Then
                 Button_head.Text = r(0)
@@ -89,7 +89,7 @@ Public Class CTUpdate
         End Select
     End Sub
 
-    Public Sub SetProgressValue(ByVal iValue As Int16)
+    Public Sub SetProgressValue(ByVal iValue As Long)
         Select Case iValue > 100
             Case True
                 CircleProgressbar1.Value = 100
@@ -112,15 +112,17 @@ Public Class CTUpdate
 
             st = ConfigurationManager.AppSettings("UpdateAddress")
 
-            Dim DOWNLOAD As New System.Net.WebClient
-            DOWNLOAD.DownloadFile(st, Dir & "\PriroLio.exe")
+            Using DOWNLOAD As New System.Net.WebClient
+                DOWNLOAD.DownloadFile(st, Dir & "\PriroLio.exe")
+            End Using
             If My.Computer.FileSystem.FileExists(Dir & "\CTBackup\PriroLio.exe") Then
                 Kill(Dir & "\CTBackup\PriroLio.exe")
             End If
             My.Computer.FileSystem.WriteAllText(Dir & "\UpdateControl.txt", "1", False)
         Catch ex As Exception
+            Invoke(New MethodInvoker(AddressOf Timer1.Stop))
             My.Computer.FileSystem.WriteAllText(Dir & "\UpdateControl.txt", "1", False)
-            CheckUpdating()
+            Invoke(New MethodInvoker(AddressOf CheckUpdating))
         End Try
     End Sub
 
@@ -150,6 +152,8 @@ Public Class CTUpdate
                     Me.Close()
             End Select
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Me.Close()
         End Try
     End Sub
     Declare Function MoveFile Lib "kernel32" Alias "MoveFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String) As Long

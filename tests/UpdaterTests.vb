@@ -76,7 +76,7 @@ Public Class UpdaterTests
         Assert.True(Within(30, Function()
                                    Dim xwininfo = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                                    windows = xwininfo.StandardOutput.ReadToEnd()
-                                   Return windows.Contains("""b" & vbCrLf & """")
+                                   Return windows.Contains("""b""")
                                End Function))
         Assert.Equal(2, Text.RegularExpressions.Regex.Matches(windows, """V9""").Count)
         Assert.Contains("""a""", windows)
