@@ -1,4 +1,4 @@
-' One test a job of the updater (../shared/JOBS.md): AlmeRio.exe runs under Mono in a temporary folder laid out
+' One test a job of the updater: AlmeRio.exe runs under Mono in a temporary folder laid out
 ' as the main program leaves it, against an update server on 127.0.0.1 that the test starts and ends.
 Public Class UpdaterTests
     Implements IDisposable
@@ -58,7 +58,7 @@ Public Class UpdaterTests
     End Function
 
     <Fact>
-    Sub J1_WithoutGoAheadQuitsAndDownloadsNothing()
+    Sub WithoutGoAheadQuitsAndDownloadsNothing()
         Start("1", "V9|a", StandIn)
         Assert.True(Updater.WaitForExit(30000))
         Assert.Equal(0, Requests)
@@ -68,7 +68,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Sub J2_ReleaseNotesFillTheHeadAndOneButtonEach()
+    Sub ReleaseNotesFillTheHeadAndOneButtonEach()
         Answer.Reset()
         Start("G", "V9|a|b", StandIn)
         ' Mono names each control's X window after its text; hidden controls have none yet.
@@ -84,7 +84,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Sub J3_J5_DownloadsTheUpdateStartsItAndCloses()
+    Sub DownloadsTheUpdateStartsItAndCloses()
         Start("G", "V9|a", StandIn)
         Assert.True(Updater.WaitForExit(30000))
         Assert.Equal(StandIn, File.ReadAllBytes(MainProgram))
@@ -94,7 +94,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Sub J4_ProgressRingStopsAtOneHundred()
+    Sub ProgressRingStopsAtOneHundred()
         Using form As New AlmeRio.CTUpdate()
             Dim ring = CType(form.Controls.Find("CircleProgressbar1", True)(0), Bunifu.Framework.UI.BunifuCircleProgressbar)
             form.SetProgressValue(150)
@@ -105,7 +105,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Sub J6_FailedDownloadRestoresTheBackup()
+    Sub FailedDownloadRestoresTheBackup()
         Start("G", "V9|a", Nothing)
         Assert.True(Within(30, Function() Not File.Exists(Backup)))
         Assert.Equal(OldBuild, File.ReadAllBytes(MainProgram))
