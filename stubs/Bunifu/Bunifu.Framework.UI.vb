@@ -1,6 +1,5 @@
 ' Stand-in for the Bunifu controls (Bunifu.Framework.UI), which no registry serves: the types and
 ' members that src/CTUpdate.Designer.vb uses, each doing its work in plain Windows Forms.
-Imports System.Drawing.Drawing2D
 
 Namespace Global.Bunifu.Framework.UI
 

@@ -1,6 +1,5 @@
 ' Stand-in for the Bunifu controls (Bunifu.UI.WinForms), which no registry serves: the types and
 ' members that src/CTUpdate.Designer.vb and src/CTUpdate.vb use, each doing its work in plain Windows Forms.
-Imports System.Threading
 
 Namespace Global.Bunifu.UI.WinForms
 
@@ -61,7 +60,7 @@ Namespace Global.Bunifu.UI.WinForms
                 control.Left = place - control.Width * (frames - frame) \ frames
                 control.Parent.Invalidate(True)
                 Redraw(control.TopLevelControl)
-                Thread.Sleep(Interval)
+                Threading.Thread.Sleep(Interval)
             Next
         End Sub
 
